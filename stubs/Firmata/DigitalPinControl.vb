@@ -24,7 +24,7 @@ Public Class DigitalPinControl
     Public Property PinNumber As Integer
     Public Property Port As Integer
 
-    Private WithEvents Slider As New TrackBar With {.Dock = DockStyle.Fill, .Maximum = 255, .TickFrequency = 15}
+    Private WithEvents Slider As New TrackBar With {.Dock = DockStyle.Fill, .Maximum = 255}
 
     Public Sub New()
         Controls.Add(Slider)
