@@ -10,7 +10,6 @@ Public Class Robot_Arm
         ' PWMValue is passed ByVal, so the clamp changes only the shown text, not the value the
         ' control raised. Only the upper bound is checked.
         If PWMValue > 180 Then PWMValue = 180
-        ' Assigning an Integer to Text compiles only with Option Strict Off.
         D3dsply.Text = PWMValue
     End Sub
 
